@@ -336,8 +336,8 @@ Public Class Form1
         TextBoxReason.Text = node2.InnerText
         tablaAgentBox.Text = node10.InnerText
         tablaAsigBox.Text = node11.InnerText
-        TransfBox.Text = TransfBox.Items(1)
-        ' This comparison is exact and case-sensitive against Items(1) = "Si". For example, "si",
+        TransfBox.Text = TransfBox.Items(If(node12.InnerText = "Si", 1, 0))
+        ' Both comparisons are exact and case-sensitive against Items(1) = "Si". For example, "si",
         ' "SI" or an empty element all show Items(0) = "No".
         If node13.InnerText = "Si" Then
             usaAelBox.Text = usaAelBox.Items(1)

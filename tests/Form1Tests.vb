@@ -84,6 +84,12 @@ Public Class Form1Tests
         Assert.Contains("<sipserver>sip.local</sipserver>", File.ReadAllText(ConfigPath))
     End Sub
 
+    <Theory, InlineData("No"), InlineData("Si")>
+    Public Sub LoadShowsTheTransferenciaAsistidaOfTheFile(ByVal siNo As String)
+        Open(siNo)
+        Assert.Equal(siNo, form.TransfBox.Text)
+    End Sub
+
     <Fact>
     Public Sub AplicarWithAMissingElementThrowsAndLeavesTheFile()
         Open("No")
