@@ -272,6 +272,7 @@ Public Class Form1
         tablaAsigBox.Text = ""
         TextBoxReason.Text = ""
         TransfBox.Text = ""
+        usaAelBox.Text = ""
     End Sub
 
     Private Sub Finalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
