@@ -104,7 +104,7 @@ Public Class Form1Tests
     Public Sub LimpiarEmptiesTheBoxes()
         Open("Si")
         form.Button2.PerformClick()
-        Assert.All(Boxes().Take(12), Sub(b) Assert.Equal("", b.Text))
+        Assert.All(Boxes(), Sub(b) Assert.Equal("", b.Text))
     End Sub
 
     <Fact>
