@@ -191,19 +191,19 @@ Public Class Form1
     ''' elements, so the file must already hold all thirteen.
     ''' </summary>
     Private Sub Aplicar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim node1 As XmlNode
-        Dim node2 As XmlNode
-        Dim node3 As XmlNode
-        Dim node4 As XmlNode
-        Dim node5 As XmlNode
-        Dim node6 As XmlNode
-        Dim node7 As XmlNode
-        Dim node8 As XmlNode
-        Dim node9 As XmlNode
-        Dim node10 As XmlNode
-        Dim node11 As XmlNode
-        Dim node12 As XmlNode
-        Dim node13 As XmlNode
+        Dim bdnombreNode As XmlNode
+        Dim razonesNode As XmlNode
+        Dim bdpassNode As XmlNode
+        Dim bdserverNode As XmlNode
+        Dim bduserNode As XmlNode
+        Dim sipdevNode As XmlNode
+        Dim sippassNode As XmlNode
+        Dim sipportNode As XmlNode
+        Dim sipserverNode As XmlNode
+        Dim tablaagenteNode As XmlNode
+        Dim tablaasignaNode As XmlNode
+        Dim tranfasistidaNode As XmlNode
+        Dim aelodpNode As XmlNode
         Dim doc As XmlDocument = New XmlDocument
         ' With no resolver, external DTDs and entities referenced by the file are not fetched
         ' during Load.
@@ -214,37 +214,37 @@ Public Class Form1
         ' These element paths must match the file exactly, including the spellings tablaasigna,
         ' razones, tranfasistida and aelodp. SelectSingleNode returns Nothing for any path it
         ' can't find.
-        node6 = doc.SelectSingleNode("datos/spinfo/sipdev")
-        node7 = doc.SelectSingleNode("datos/spinfo/sippass")
-        node9 = doc.SelectSingleNode("datos/spinfo/sipserver")
-        node8 = doc.SelectSingleNode("datos/spinfo/sipport")
-        node4 = doc.SelectSingleNode("datos/spinfo/bdserver")
-        node1 = doc.SelectSingleNode("datos/spinfo/bdnombre")
-        node5 = doc.SelectSingleNode("datos/spinfo/bduser")
-        node3 = doc.SelectSingleNode("datos/spinfo/bdpass")
-        node10 = doc.SelectSingleNode("datos/spinfo/tablaagente")
-        node11 = doc.SelectSingleNode("datos/spinfo/tablaasigna")
-        node2 = doc.SelectSingleNode("datos/spinfo/razones")
-        node12 = doc.SelectSingleNode("datos/spinfo/tranfasistida")
-        node13 = doc.SelectSingleNode("datos/spinfo/aelodp")
+        sipdevNode = doc.SelectSingleNode("datos/spinfo/sipdev")
+        sippassNode = doc.SelectSingleNode("datos/spinfo/sippass")
+        sipserverNode = doc.SelectSingleNode("datos/spinfo/sipserver")
+        sipportNode = doc.SelectSingleNode("datos/spinfo/sipport")
+        bdserverNode = doc.SelectSingleNode("datos/spinfo/bdserver")
+        bdnombreNode = doc.SelectSingleNode("datos/spinfo/bdnombre")
+        bduserNode = doc.SelectSingleNode("datos/spinfo/bduser")
+        bdpassNode = doc.SelectSingleNode("datos/spinfo/bdpass")
+        tablaagenteNode = doc.SelectSingleNode("datos/spinfo/tablaagente")
+        tablaasignaNode = doc.SelectSingleNode("datos/spinfo/tablaasigna")
+        razonesNode = doc.SelectSingleNode("datos/spinfo/razones")
+        tranfasistidaNode = doc.SelectSingleNode("datos/spinfo/tranfasistida")
+        aelodpNode = doc.SelectSingleNode("datos/spinfo/aelodp")
 
         ' If any lookup returned Nothing, the assignment for that element throws before Save runs,
         ' and the file keeps its previous contents.
-        node6.InnerText = sipDevBox.Text
-        node7.InnerText = sipPassbox.Text
-        node9.InnerText = sipSvrBox.Text
-        node8.InnerText = sipPortBox.Text
-        node4.InnerText = bdSvrBox.Text
-        node1.InnerText = bdNameBox.Text
-        node5.InnerText = bdUserBox.Text
-        node3.InnerText = bdPassBox.Text
-        node2.InnerText = TextBoxReason.Text
-        node10.InnerText = tablaAgentBox.Text
-        node11.InnerText = tablaAsigBox.Text
+        sipdevNode.InnerText = sipDevBox.Text
+        sippassNode.InnerText = sipPassbox.Text
+        sipserverNode.InnerText = sipSvrBox.Text
+        sipportNode.InnerText = sipPortBox.Text
+        bdserverNode.InnerText = bdSvrBox.Text
+        bdnombreNode.InnerText = bdNameBox.Text
+        bduserNode.InnerText = bdUserBox.Text
+        bdpassNode.InnerText = bdPassBox.Text
+        razonesNode.InnerText = TextBoxReason.Text
+        tablaagenteNode.InnerText = tablaAgentBox.Text
+        tablaasignaNode.InnerText = tablaAsigBox.Text
         ' Both combos allow free typing, so the saved text is whatever is shown, not only "No" or
         ' "Si".
-        node12.InnerText = TransfBox.Text
-        node13.InnerText = usaAelBox.Text
+        tranfasistidaNode.InnerText = TransfBox.Text
+        aelodpNode.InnerText = usaAelBox.Text
         doc.Save(Application.StartupPath & "\" & "Config_CcSoftPhone.xml")
 
         doc = Nothing
@@ -292,55 +292,55 @@ Public Class Form1
         Dim doc As XmlDocument = New XmlDocument
         doc.XmlResolver = Nothing
         doc.Load(Application.StartupPath & "\" & "Config_CcSoftPhone.xml")
-        Dim node1 As XmlNode
-        Dim node2 As XmlNode
-        Dim node3 As XmlNode
-        Dim node4 As XmlNode
-        Dim node5 As XmlNode
-        Dim node6 As XmlNode
-        Dim node7 As XmlNode
-        Dim node8 As XmlNode
-        Dim node9 As XmlNode
-        Dim node10 As XmlNode
-        Dim node11 As XmlNode
-        Dim node12 As XmlNode
-        Dim node13 As XmlNode
+        Dim bdnombreNode As XmlNode
+        Dim razonesNode As XmlNode
+        Dim bdpassNode As XmlNode
+        Dim bdserverNode As XmlNode
+        Dim bduserNode As XmlNode
+        Dim sipdevNode As XmlNode
+        Dim sippassNode As XmlNode
+        Dim sipportNode As XmlNode
+        Dim sipserverNode As XmlNode
+        Dim tablaagenteNode As XmlNode
+        Dim tablaasignaNode As XmlNode
+        Dim tranfasistidaNode As XmlNode
+        Dim aelodpNode As XmlNode
 
         If doc.DocumentElement Is Nothing Then
             Exit Sub
         End If
 
-        node6 = doc.SelectSingleNode("datos/spinfo/sipdev")
-        node7 = doc.SelectSingleNode("datos/spinfo/sippass")
-        node9 = doc.SelectSingleNode("datos/spinfo/sipserver")
-        node8 = doc.SelectSingleNode("datos/spinfo/sipport")
-        node4 = doc.SelectSingleNode("datos/spinfo/bdserver")
-        node1 = doc.SelectSingleNode("datos/spinfo/bdnombre")
-        node5 = doc.SelectSingleNode("datos/spinfo/bduser")
-        node3 = doc.SelectSingleNode("datos/spinfo/bdpass")
-        node10 = doc.SelectSingleNode("datos/spinfo/tablaagente")
-        node11 = doc.SelectSingleNode("datos/spinfo/tablaasigna")
-        node2 = doc.SelectSingleNode("datos/spinfo/razones")
-        node12 = doc.SelectSingleNode("datos/spinfo/tranfasistida")
-        node13 = doc.SelectSingleNode("datos/spinfo/aelodp")
+        sipdevNode = doc.SelectSingleNode("datos/spinfo/sipdev")
+        sippassNode = doc.SelectSingleNode("datos/spinfo/sippass")
+        sipserverNode = doc.SelectSingleNode("datos/spinfo/sipserver")
+        sipportNode = doc.SelectSingleNode("datos/spinfo/sipport")
+        bdserverNode = doc.SelectSingleNode("datos/spinfo/bdserver")
+        bdnombreNode = doc.SelectSingleNode("datos/spinfo/bdnombre")
+        bduserNode = doc.SelectSingleNode("datos/spinfo/bduser")
+        bdpassNode = doc.SelectSingleNode("datos/spinfo/bdpass")
+        tablaagenteNode = doc.SelectSingleNode("datos/spinfo/tablaagente")
+        tablaasignaNode = doc.SelectSingleNode("datos/spinfo/tablaasigna")
+        razonesNode = doc.SelectSingleNode("datos/spinfo/razones")
+        tranfasistidaNode = doc.SelectSingleNode("datos/spinfo/tranfasistida")
+        aelodpNode = doc.SelectSingleNode("datos/spinfo/aelodp")
 
         ' As in Aplicar_Click, a missing element leaves its node Nothing. Reading InnerText then
         ' throws, and the remaining boxes stay unfilled.
-        sipDevBox.Text = node6.InnerText
-        sipPassbox.Text = node7.InnerText
-        sipSvrBox.Text = node9.InnerText
-        sipPortBox.Text = node8.InnerText
-        bdSvrBox.Text = node4.InnerText
-        bdNameBox.Text = node1.InnerText
-        bdUserBox.Text = node5.InnerText
-        bdPassBox.Text = node3.InnerText
-        TextBoxReason.Text = node2.InnerText
-        tablaAgentBox.Text = node10.InnerText
-        tablaAsigBox.Text = node11.InnerText
-        TransfBox.Text = TransfBox.Items(If(node12.InnerText = "Si", 1, 0))
+        sipDevBox.Text = sipdevNode.InnerText
+        sipPassbox.Text = sippassNode.InnerText
+        sipSvrBox.Text = sipserverNode.InnerText
+        sipPortBox.Text = sipportNode.InnerText
+        bdSvrBox.Text = bdserverNode.InnerText
+        bdNameBox.Text = bdnombreNode.InnerText
+        bdUserBox.Text = bduserNode.InnerText
+        bdPassBox.Text = bdpassNode.InnerText
+        TextBoxReason.Text = razonesNode.InnerText
+        tablaAgentBox.Text = tablaagenteNode.InnerText
+        tablaAsigBox.Text = tablaasignaNode.InnerText
+        TransfBox.Text = TransfBox.Items(If(tranfasistidaNode.InnerText = "Si", 1, 0))
         ' Both comparisons are exact and case-sensitive against Items(1) = "Si". For example, "si",
         ' "SI" or an empty element all show Items(0) = "No".
-        If node13.InnerText = "Si" Then
+        If aelodpNode.InnerText = "Si" Then
             usaAelBox.Text = usaAelBox.Items(1)
         Else
             usaAelBox.Text = usaAelBox.Items(0)
