@@ -33,7 +33,7 @@ Public Class Form1
     ''' current content. With a blank box, Enter keeps focus here and Tab sends focus to the
     ''' previous control, which for this first field is Button3.
     ''' </summary>
-    Private Sub sipDevice_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles sipDevBox.PreviewKeyDown
+    Private Sub sipDevBox_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles sipDevBox.PreviewKeyDown
         sipdevice = sipDevBox.Text
         If e.KeyCode = Keys.Enter And sipdevice = "" Then
             MessageBoxEx.Show("El Nombre del Dispositivo SIP No Puede Estar en Blanco", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -47,9 +47,9 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same pattern as sipDevice_keyup. A blank box on Tab sends focus back to sipDevBox.
+    ''' Same pattern as sipDevBox_PreviewKeyDown. A blank box on Tab sends focus back to sipDevBox.
     ''' </summary>
-    Private Sub sipDevPass_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles sipPassbox.PreviewKeyDown
+    Private Sub sipPassbox_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles sipPassbox.PreviewKeyDown
         sippass = sipPassbox.Text
         If e.KeyCode = Keys.Enter And sippass = "" Then
             MessageBoxEx.Show("El Password Dispositivo SIP No Puede Estar en Blanco", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -60,7 +60,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub sipServer_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles sipSvrBox.PreviewKeyDown
+    Private Sub sipSvrBox_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles sipSvrBox.PreviewKeyDown
         sipserver = sipSvrBox.Text
         If e.KeyCode = Keys.Enter And sipserver = "" Then
             MessageBoxEx.Show("La Dirección del Servidor SIP No Puede Estar en Blanco", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -71,7 +71,7 @@ Public Class Form1
         End If
 
     End Sub
-    Private Sub sipServerPort_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles sipPortBox.PreviewKeyDown
+    Private Sub sipPortBox_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles sipPortBox.PreviewKeyDown
         sipport = sipPortBox.Text
         If e.KeyCode = Keys.Enter And sipport = "" Then
             MessageBoxEx.Show("El Puerto del Servidor SIP No Puede Estar en Blanco", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -82,7 +82,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub bdServer_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles bdSvrBox.PreviewKeyDown
+    Private Sub bdSvrBox_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles bdSvrBox.PreviewKeyDown
         bdserver = bdSvrBox.Text
         If e.KeyCode = Keys.Enter And bdserver = "" Then
             MessageBoxEx.Show("El Servidor de la Base de Datos No Puede Estar en Blanco", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -93,7 +93,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub bdNombre_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles bdNameBox.PreviewKeyDown
+    Private Sub bdNameBox_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles bdNameBox.PreviewKeyDown
         bdnombre = bdNameBox.Text
         If e.KeyCode = Keys.Enter And bdnombre = "" Then
             MessageBoxEx.Show("El Nombre de la Base de Datos No Puede Estar en Blanco", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -104,7 +104,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub bdUser_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles bdUserBox.PreviewKeyDown
+    Private Sub bdUserBox_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles bdUserBox.PreviewKeyDown
         bduser = bdUserBox.Text
         If e.KeyCode = Keys.Enter And bduser = "" Then
             MessageBoxEx.Show("El Usuario de la Bases de Datos No Puede Estar en Blanco", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -115,7 +115,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub bdPass_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles bdPassBox.PreviewKeyDown
+    Private Sub bdPassBox_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles bdPassBox.PreviewKeyDown
         bdpass = bdPassBox.Text
         If e.KeyCode = Keys.Enter And bdpass = "" Then
             MessageBoxEx.Show("El Password de la Bases de Datos No Puede Estar en Blanco", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -126,7 +126,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub tablaAgente_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles tablaAgentBox.PreviewKeyDown
+    Private Sub tablaAgentBox_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles tablaAgentBox.PreviewKeyDown
         tablagente = tablaAgentBox.Text
         If e.KeyCode = Keys.Enter And tablagente = "" Then
             MessageBoxEx.Show("El Nombre de la Tabla de Agentes No Puede Estar en Blanco", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -137,7 +137,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub tablaAsig_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles tablaAsigBox.PreviewKeyDown
+    Private Sub tablaAsigBox_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles tablaAsigBox.PreviewKeyDown
         tablasig = tablaAsigBox.Text
         If e.KeyCode = Keys.Enter And tablasig = "" Then
             MessageBoxEx.Show("El Nombre de la Tabla de Asignación de Agentes No Puede Estar en Blanco", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -147,7 +147,7 @@ Public Class Form1
             tablaAgentBox.Focus()
         End If
     End Sub
-    Private Sub reason_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles TextBoxReason.PreviewKeyDown
+    Private Sub TextBoxReason_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles TextBoxReason.PreviewKeyDown
         bdreason = TextBoxReason.Text
         If e.KeyCode = Keys.Enter And bdreason = "" Then
             MessageBoxEx.Show("El Nombre de la Tabla de Razones No Puede Estar en Blanco", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -161,7 +161,7 @@ Public Class Form1
     ''' This uses KeyDown, not PreviewKeyDown. Any key that doesn't trigger the warning moves focus
     ''' to TransfBox, including Enter or Tab once a choice is made.
     ''' </summary>
-    Private Sub usaaelbox_previewkeydown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles usaAelBox.KeyDown
+    Private Sub usaAelBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles usaAelBox.KeyDown
         usaael = usaAelBox.Text
         If (e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Tab) And usaael = "" Then
             MessageBoxEx.Show("Debe Escoger SI / NO", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -173,10 +173,10 @@ Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Same rule as usaaelbox_previewkeydown. Any non-warning key moves focus to Button1 (Aplicar),
+    ''' Same rule as usaAelBox_KeyDown. Any non-warning key moves focus to Button1 (Aplicar),
     ''' and a blank box on Tab goes back to usaAelBox.
     ''' </summary>
-    Private Sub transfbox_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TransfBox.KeyDown
+    Private Sub TransfBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TransfBox.KeyDown
         transfasis = TransfBox.Text
         If (e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Tab) And transfasis = "" Then
             MessageBoxEx.Show("Debe Escoger SI / NO", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
